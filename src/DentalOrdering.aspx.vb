@@ -3,7 +3,6 @@ Imports System.Collections.Generic
 Imports Mediware.CAS.Domain.Codes.Entities
 Imports DentalOption = Mediware.CAS.Domain.Functions.Entities.DentalOption
 Imports DentalOptionType = Mediware.CAS.Domain.Functions.Types.DentalOptionType
-Imports DentalOptionCollection = System.Collections.Generic.List(Of Mediware.CAS.Domain.Functions.Entities.DentalOption)
 Imports Mediware.CAS.Domain.Functions.Entities
 Imports Mediware.CAS.Domain.Functions.Types
 Imports SessionUtil

@@ -1,6 +1,6 @@
 Imports System.Web
-Imports Cylaza.Mediware.CAS.Domain
-Imports Cylaza.Mediware.CAS.Core
+Imports Cylaza.Sysatro.CAS.Domain
+Imports Cylaza.Sysatro.CAS.Core
 
 Partial Public Class EMR_DentalOrderingSummary
     Inherits System.Web.UI.Page

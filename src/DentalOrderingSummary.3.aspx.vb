@@ -1,11 +1,11 @@
 #Region "Imports"
 
-Imports Cylaza.Mediware.CAS.Domain
+Imports Cylaza.Sysatro.CAS.Domain
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
 Imports System.Drawing
 Imports System.globalization
-Imports Cylaza.Mediware.CAS.Core
+Imports Cylaza.Sysatro.CAS.Core
 Imports System.Web.HttpContext
 Imports System.Web.HttpServerUtility
 Imports System.IO

@@ -1,4 +1,4 @@
-Imports Cylaza.Mediware.CAS.Domain
+Imports Cylaza.Sysatro.CAS.Domain
 Imports System.Web
 Partial Class EMR_DentalOrderingSummary
     Inherits System.Web.UI.Page

@@ -11,75 +11,6 @@ Partial Public Class emr_dentalorderingsummary_aspx
     Inherits Global.EMR_DentalOrderingSummary
 
     ''' <summary>
-    ''' Each label field matches the ID string given to its control. A label is reachable from page
-    ''' code only through its field, and the field stays Nothing until that label's build function
-    ''' has run.
-    ''' </summary>
-    Protected WithEvents LBRRecL6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents LBRRecL7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents LBRRecL8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    ''' <summary>
-    ''' The container itself is kept in a field too, so page code can reach the div and every child
-    ''' added to it.
-    ''' </summary>
-    Protected WithEvents divLowerBuccalRgt As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    ''' <summary>
-    ''' The image field is assigned inside its build function, just like the labels.
-    ''' </summary>
-    Protected WithEvents imgUpperpalatalRgt As Global.System.Web.UI.HtmlControls.HtmlImage
-    ''' <summary>
-    ''' The UPRPoc and UPRRec rows each have 16 labels, R8 down to R1 and then L1 up to L8, matching
-    ''' the column order of the lower rows.
-    ''' </summary>
-    Protected WithEvents UPRPocR8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocR1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRPocL8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecR1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRRecL8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    ''' <summary>
-    ''' The UPRMob fields follow the same R8…R1, L1… naming as the other rows.
-    ''' </summary>
-    Protected WithEvents UPRMobR8 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR7 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR6 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR5 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobR1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobL1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobL2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobL3 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-    Protected WithEvents UPRMobL4 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    ''' <summary>
     ''' The debugger steps over code marked with this attribute when only user code is being
     ''' debugged, so breakpoints belong in the page's own handlers.
     ''' </summary>
@@ -286,7 +217,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
         imgUpperpalatalRgt = ctrl
         ' The height of 100% only takes effect when the parent has a set height. The z-index only
         ' applies if the image is positioned by other CSS.
-        CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%; width: 100%; z-index: 24;")
+        CType(ctrl, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
         ctrl.ID = "imgUpperpalatalRgt"
         ctrl.Src = ""
         result = ctrl

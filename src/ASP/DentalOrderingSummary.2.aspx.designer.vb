@@ -352,7 +352,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
     Private Function __BuildControlimgUpperBuccalRgt() As HtmlImage
         Dim img As New HtmlImage()
         imgUpperBuccalRgt = img
-        CType(img, IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%; width: 100%; z-index: 24;")
+        CType(img, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
         img.ID = "imgUpperBuccalRgt"
         img.Src = ""
         CType(img, IAttributeAccessor).SetAttribute("data-url", "")

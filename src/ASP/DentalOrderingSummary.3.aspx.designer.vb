@@ -290,7 +290,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
         Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlImage
         ctrl = New Global.System.Web.UI.HtmlControls.HtmlImage()
         Me.imgUpperLingualRgt = ctrl
-        ctrl.Attributes("style") = "width: 100%; height: 100%; width: 100%; z-index: 24;"
+        ctrl.Attributes("style") = "height: 100%; width: 100%; z-index: 24;"
         ctrl.ID = "imgUpperLingualRgt"
         ctrl.Src = ""
         Return ctrl

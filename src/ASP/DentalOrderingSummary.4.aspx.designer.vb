@@ -326,7 +326,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
     Private Function __BuildControlImgProcedure() As HtmlImage
         Dim img As New HtmlImage()
         ImgProcedure = img
-        CType(img, IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%; width: 100%; z-index: 24;")
+        CType(img, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
         img.ID = "ImgProcedure"
         img.Src = ""
         CType(img, IAttributeAccessor).SetAttribute("data-url", "")

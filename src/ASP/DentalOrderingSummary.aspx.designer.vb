@@ -518,7 +518,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
 
         Me.imgUpperLingualRgtExam = ctrl
 
-        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%; width: 100%; z-index: 24;")
+        CType(ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
         ctrl.ID = "imgUpperLingualRgtExam"
         ctrl.Src = ""
 

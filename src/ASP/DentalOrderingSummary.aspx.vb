@@ -471,7 +471,7 @@ Return __ctrl
 ' The field gives the rest of the page class a typed reference to the lower chart image.
 imgLowerBuccalRgtExam = __ctrl
 ' The style stretches the image to the full width and height of the element around it.
-__ctrl.Attributes("style") = "width: 100%; height: 100%; width: 100%; z-index: 24;"
+__ctrl.Attributes("style") = "height: 100%; width: 100%; z-index: 24;"
 __ctrl.ID = "imgLowerBuccalRgtExam"
 __ctrl.Src = ""
 ' Entries in Attributes are written verbatim into the rendered img tag, so this appears as a

@@ -579,7 +579,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlImage
         Me.imgLowerBuccalRgt = __ctrl
-        __ctrl.Attributes("style") = "width: 100%; height: 100%; width: 100%; z-index: 24;"
+        __ctrl.Attributes("style") = "height: 100%; width: 100%; z-index: 24;"
         Me.imgLowerBuccalRgt.ID = "imgLowerBuccalRgt"
         Me.imgLowerBuccalRgt.Src = ""
         __ctrl.Attributes("data-url") = ""

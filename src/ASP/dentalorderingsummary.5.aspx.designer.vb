@@ -38,7 +38,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
     Private Function __BuildControlimgDiagnosis() As HtmlImage
         Dim diagnosisImage As New HtmlImage()
         imgDiagnosis = diagnosisImage
-        CType(diagnosisImage, IAttributeAccessor).SetAttribute("style", "width: 80%; height: 100%; width: 100%; z-index: 24;")
+        CType(diagnosisImage, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
         diagnosisImage.ID = "imgDiagnosis"
         diagnosisImage.Src = ""
         CType(diagnosisImage, IAttributeAccessor).SetAttribute("data-url", "")

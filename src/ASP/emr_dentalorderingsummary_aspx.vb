@@ -409,7 +409,7 @@ Namespace ASP
         Private Function __BuildControlimgUpperBuccalRgtExam() As HtmlImage
             Dim ctrl As New HtmlImage()
             imgUpperBuccalRgtExam = ctrl
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%; width: 100%; z-index: 24;")
+            CType(ctrl, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
             ctrl.ID = "imgUpperBuccalRgtExam"
             ctrl.Src = ""
             CType(ctrl, IAttributeAccessor).SetAttribute("data-url", "")
