@@ -13,7 +13,8 @@ install_deps
 build
 mkdir -p "$STORE/PatientDocs/P1001/Dental/1003"
 cp "$REPO/src/Documents/Temp/UpperBuccal.png" "$STORE/PatientDocs/P1001/Dental/1003/P1001-UpperBuccalRgt.png"
-start_db dental "$REPO/db/demo.sql" "http://127.0.0.1:$HTTP_PORT/files" "ftp://127.0.0.1:$FTP_PORT"
+start_pg
+create_db dental "$REPO/db/demo.sql" "http://127.0.0.1:$HTTP_PORT/files" "ftp://127.0.0.1:$FTP_PORT"
 start_ftp "$STORE" "$FTP_PORT"
 start_site "$REPO/src" "$HTTP_PORT" "$FCGI_PORT" "$STORE"
 echo "http://127.0.0.1:$HTTP_PORT/EMR/DentalOrderingSummary.aspx?pt_no=P1001&DoCode=D01&OPIP=OP&VisitDate=20/11/2026&er=0"

@@ -78,7 +78,7 @@ CREATE TABLE op_consult (
     pt_no      varchar(20) NOT NULL REFERENCES patient,
     vn_slno    varchar(20) NOT NULL,
     do_code    varchar(10) NOT NULL REFERENCES doctor,
-    opc_mhcode varchar(10) REFERENCES hospital,
+    opc_mhcode varchar(10),
     opc_date   date NOT NULL,
     opc_dental char(1) NOT NULL DEFAULT 'Y',
     opc_cancel char(1) NOT NULL DEFAULT 'N'

@@ -23,20 +23,22 @@ build() {
     dotnet build "$REPO/src/App.vbproj" -nologo -v q
 }
 
-# start_db NAME DATA_FILE HTTP_URL FTP_URL: starts PostgreSQL and, when database NAME is new,
-# creates it with the schema and the given data.
-start_db() {
-    local name=$1 data=$2
+start_pg() {
     if ! pg_lsclusters -h | grep -q ' online'; then
         pg_ctlcluster 15 main start
         STARTED_DB=1
     fi
     psql_admin -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'dental'" | grep -q 1 ||
         psql_admin -c "CREATE ROLE dental LOGIN PASSWORD 'dental'"
-    if ! psql_admin -tAc "SELECT 1 FROM pg_database WHERE datname = '$name'" | grep -q 1; then
-        psql_admin -c "CREATE DATABASE $name OWNER dental"
-        PGPASSWORD=dental psql -q -h 127.0.0.1 -U dental -d "$name" -v ON_ERROR_STOP=1 \
-            -v http_url="$3" -v ftp_url="$4" -f "$REPO/db/schema.sql" -f "$data"
+}
+
+# create_db NAME DATA_FILE HTTP_URL FTP_URL: when database NAME is new, creates it with the
+# schema and the given data, whose file store is at HTTP_URL and FTP_URL.
+create_db() {
+    if ! psql_admin -tAc "SELECT 1 FROM pg_database WHERE datname = '$1'" | grep -q 1; then
+        psql_admin -c "CREATE DATABASE $1 OWNER dental"
+        PGPASSWORD=dental psql -q -h 127.0.0.1 -U dental -d "$1" -v ON_ERROR_STOP=1 \
+            -v http_url="$3" -v ftp_url="$4" -f "$REPO/db/schema.sql" -f "$2"
     fi
 }
 
@@ -46,7 +48,7 @@ psql_admin() {
 
 # start_ftp DIR PORT: the patient file store over FTP, user and password "dental".
 start_ftp() {
-    /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p "$2" -d "$1" -u dental -P dental >"$RUN/ftp.log" 2>&1 &
+    /usr/bin/python3 "$REPO/scripts/ftp_server.py" "$1" "$2" dental dental >"$RUN/ftp.log" 2>&1 &
     PIDS+=($!)
 }
 

@@ -46,6 +46,7 @@ Partial Class EMR_DentalOrderingSummary
         Dim res As Boolean
         Dim tempval As Integer = 1
         Try
+            Sdetails = Sbll.GetHospitalSettings()
             If sNewFileNameExam <> "" Then
                 res = CheckIfFtpFileExists(hidVisitSlNo.Value, Request("pt_no"), hidDoCode.Value, sNewFileNameExam)
                 If (res = True) Then
@@ -129,6 +130,7 @@ Partial Class EMR_DentalOrderingSummary
         Dim res As Boolean
         Dim tempval As Integer = 1
         Try
+            Sdetails = Sbll.GetHospitalSettings()
             If sNewFileNameExam <> "" Then
                 res = CheckIfFtpFileExists(hidVisitSlNo.Value, Request("pt_no"), hidDoCode.Value, sNewFileNameExam)
                 If (res = True) Then
