@@ -46,8 +46,18 @@ Public Module Site
     ''' The inner HTML of the element with the given id; Nothing when it is not rendered.
     ''' </summary>
     Public Function Inner(ByVal html As String, ByVal id As String) As String
-        Dim found As Match = Regex.Match(html, "<(\w+) [^>]*id=""" & id & """[^>]*>(.*?)</\1>", RegexOptions.Singleline)
-        Return If(found.Success, found.Groups(2).Value, Nothing)
+        Dim open As Match = Regex.Match(html, "<(\w+)[^>]* id=""" & id & """[^>]*>")
+        If Not open.Success Then
+            Return Nothing
+        End If
+        Dim depth As Integer = 1
+        For Each tag As Match In Regex.Matches(html.Substring(open.Index + open.Length), "<(/?)" & open.Groups(1).Value & "\b")
+            depth += If(tag.Groups(1).Value = "", 1, -1)
+            If depth = 0 Then
+                Return html.Substring(open.Index + open.Length, tag.Index)
+            End If
+        Next
+        Return Nothing
     End Function
 
     ''' <summary>
