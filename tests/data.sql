@@ -1,7 +1,8 @@
 -- The tests' own data. T100 has three dental visits: 501 (insured, with orders, diagnoses, both
--- charts and an examination entry), 502 (not insured, a chart of zeros with a treatment plan)
--- and 503 (another doctor, nothing recorded). T200 has no visits. T300 has no file store of its
--- own and one visit at no hospital. psql's variables http_url and ftp_url give the file store.
+-- charts and an examination entry), 502 (not insured, charts of zeros with a treatment plan and
+-- an examination text) and 503 (another doctor, nothing recorded). T200 has no visits. T300 has
+-- no file store of its own and one visit at no hospital. psql's variables http_url and ftp_url
+-- give the file store.
 
 INSERT INTO hospital VALUES
     ('H1', 'North Clinic', '1 North Road', '555 0001', 'Y'),
@@ -48,7 +49,8 @@ INSERT INTO scheme_tariff VALUES ('SILV', 'PR1', 80.00);
 INSERT INTO dental_order (pt_no, vn_slno, do_code, tooth_no, surface, pr_code, qty, order_date, remarks) VALUES
     ('T100', 'K1', 'D1', '11', 'M', 'PR1', 2, '2026-06-10', 'Check <bite>'),
     ('T100', 'K1', 'D1', '12', 'D', 'PR2', 1, '2026-06-11', NULL),
-    ('T100', 'K2', 'D1', '21', 'O', 'PR1', 1, '2026-05-01', NULL);
+    ('T100', 'K2', 'D1', '21', 'O', 'PR1', 1, '2026-05-01', NULL),
+    ('T300', 'K9', 'D1', '31', '', 'PR2', 1, '2026-03-03', NULL);
 
 INSERT INTO icd_master VALUES ('K02.1', 'Caries of dentine'), ('K05.2', 'Acute periodontitis');
 
@@ -63,12 +65,16 @@ INSERT INTO dental_exam (opn_key, pt_no, vn_slno, do_code, pcc_treatmentplan, pc
     (502, 'T100', 'K2', 'D1', 'Plan B', 'Plan before B'),
     (503, 'T100', 'K3', 'D2', NULL, NULL);
 
+INSERT INTO dental_exam (opn_key, pt_no, vn_slno, do_code, ubuc_rpoc1) VALUES (509, 'T300', 'K9', 'D1', 1);
+
 INSERT INTO dental_exam_entry (opn_key, pt_no, vn_slno, do_code, pcc_exammination, rh_code, pcc_prevexaminremarks,
                                lym_symm, lym_swel, lym_pain, lym_oth, io_lips, io_tonque, gst_entry, ps_archi,
                                p_bleeding, p_supression, p_pocketing) VALUES
     (501, 'T100', 'K1', 'D1', 'Exam <b>text</b>', 'RH1', 'Earlier exam', 'N', 'Y', 'Y', 'Nodes firm', 'Dry', 'Coated',
      'Soft', 'Flat', 'N', 'Y', 'Y'),
-    (503, 'T100', 'K3', 'D2', NULL, NULL, NULL, 'N', 'N', 'N', NULL, NULL, NULL, NULL, NULL, 'N', 'N', 'N');
+    (502, 'T100', 'K2', 'D1', 'Only text', NULL, NULL, 'N', 'N', 'N', NULL, NULL, NULL, NULL, NULL, 'N', 'N', 'N'),
+    (503, 'T100', 'K3', 'D2', NULL, NULL, NULL, 'N', 'N', 'N', NULL, NULL, NULL, NULL, NULL, 'N', 'N', 'N'),
+    (509, 'T300', 'K9', 'D1', NULL, NULL, NULL, 'Y', 'N', 'Y', NULL, NULL, NULL, NULL, NULL, 'Y', 'N', 'Y');
 
 -- Every reading of visit 501 differs: in the order's chart 1 to 160, in the examination's 201 to
 -- 360, in the columns' order in the schema.
