@@ -11,8 +11,7 @@ trap 'exit 0' INT TERM
 
 install_deps
 build
-mkdir -p "$STORE/PatientDocs/P1001/Dental/1003"
-cp "$REPO/src/Documents/Temp/UpperBuccal.png" "$STORE/PatientDocs/P1001/Dental/1003/P1001-UpperBuccalRgt.png"
+put_in_store "$STORE" P1001/Dental/1003/P1001-UpperBuccalRgt.png
 start_pg
 create_db dental "$REPO/db/demo.sql" "http://127.0.0.1:$HTTP_PORT/files" "ftp://127.0.0.1:$FTP_PORT"
 start_ftp "$STORE" "$FTP_PORT"

@@ -46,6 +46,16 @@ psql_admin() {
     runuser -u postgres -- psql -q -d postgres "$@"
 }
 
+# put_in_store STORE PATH...: a blank chart image at PatientDocs/PATH of the file store STORE.
+put_in_store() {
+    local store=$1 file
+    shift
+    for file in "$@"; do
+        mkdir -p "$store/PatientDocs/$(dirname "$file")"
+        cp "$REPO/src/Documents/Temp/UpperBuccal.png" "$store/PatientDocs/$file"
+    done
+}
+
 # start_ftp DIR PORT: the patient file store over FTP, user and password "dental".
 start_ftp() {
     /usr/bin/python3 "$REPO/scripts/ftp_server.py" "$1" "$2" dental dental >"$RUN/ftp.log" 2>&1 &

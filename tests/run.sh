@@ -20,10 +20,8 @@ for part in bin html Documents Img; do ln -s "$REPO/src/$part" "$RUN/site/$part"
 sed 's/Database=dental;/Database=dental_test;/' "$REPO/src/web.config" >"$RUN/site/web.config"
 # The file store holds an upper buccal chart for T100's visit 501, and one and the order's teeth
 # chart for T300's visit 509.
-for file in T100/Dental/501/T100-UpperBuccalRgt.png T300/Dental/509/T300-UpperBuccalRgt.png T300/Dental/509/T300-Teeth.png; do
-    mkdir -p "$STORE/PatientDocs/$(dirname "$file")"
-    cp "$REPO/src/Documents/Temp/UpperBuccal.png" "$STORE/PatientDocs/$file"
-done
+put_in_store "$STORE" T100/Dental/501/T100-UpperBuccalRgt.png T300/Dental/509/T300-UpperBuccalRgt.png \
+    T300/Dental/509/T300-Teeth.png
 
 start_pg
 psql_admin -c "DROP DATABASE IF EXISTS dental_test"
