@@ -14,10 +14,10 @@ INSERT INTO scanned_file_path VALUES (1, :'http_url', :'ftp_url', 'dental', 'den
 
 INSERT INTO patient VALUES
     ('P1001', 'MR.', 'JOHN SMITH', '7 Hill Street', 'Port City', 'North Region', NULL, 'M', '1980-03-15',
-     '555 1234', 'john.smith@example.com', '555 9876', 'Referral', 'Canadian', 'None', 'North', 'Engineer',
-     'Married', 'Mary Smith', 'Wife', '2020-01-10', 1),
+     '555 1234', '555 2468', 'john.smith@example.com', '555 9876', 'Referral', 'Canadian', 'None', 'North',
+     'Engineer', 'Married', 'Mary Smith', 'Wife', '2020-01-10', 1),
     ('P1002', 'MS.', 'ANNA LEE', '3 Park Avenue', NULL, NULL, NULL, 'F', '1992-07-01',
-     NULL, NULL, '555 4321', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, '2024-05-02', NULL);
+     NULL, NULL, NULL, '555 4321', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, '2024-05-02', NULL);
 
 INSERT INTO insurance VALUES ('INS5001', 'Harbour Mutual');
 

@@ -45,6 +45,7 @@ CREATE TABLE patient (
     ptc_sex             char(1) NOT NULL,
     ptd_dob             date,
     ptc_lophone         varchar(30),
+    ptc_workphone       varchar(30),
     ptc_email           varchar(100),
     ptc_mobile          varchar(30),
     sourceofinformation varchar(50),

@@ -75,6 +75,7 @@ Partial Class EMR_DentalOrderingSummary
             ' and no file content is transferred.
             ftpRequest.Method = System.Net.WebRequestMethods.Ftp.GetFileSize
             Dim ftpResponses As System.Net.FtpWebResponse = CType(ftpRequest.GetResponse(), System.Net.FtpWebResponse)
+            ftpResponses.Close()
             Return True
 
         Catch WebExcp As WebException
@@ -191,7 +192,7 @@ Partial Class EMR_DentalOrderingSummary
                     Bodystr = Bodystr.Replace("[DoVisit]", "")
                 End If
                 Bodystr = Bodystr.Replace("[Home]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_LOPHONE").ToString))
-                Bodystr = Bodystr.Replace("[Work]", Server.HtmlEncode(dtdoctor.Rows(0)("PT_NO").ToString))
+                Bodystr = Bodystr.Replace("[Work]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_WORKPHONE").ToString))
                 Bodystr = Bodystr.Replace("[Email]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_EMAIL").ToString))
                 Bodystr = Bodystr.Replace("[Mobile]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_MOBILE").ToString))
                 ' The first doctor is assumed to exist. An empty list throws here, which abandons
@@ -253,7 +254,7 @@ Partial Class EMR_DentalOrderingSummary
             PrintAreaDiv.InnerHtml = Bodystr
             PrintAreaBottom.InnerHtml = Footerstr
 
-            RunScript("$('#PrintAreaDiv').css('display','none;');")
+            RunScript("$('#PrintAreaDiv').css('display','none');")
 
         Catch ex As Exception
             Gen.AddToLogFile("Method : " + System.Reflection.MethodBase.GetCurrentMethod().Name + " , Exception: " + ex.Message + " Exception Path : " + System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")

@@ -18,6 +18,7 @@ Public Class PrintTests
         Assert.Contains("<b>Address:</b> Line 1,Line 2 Line 3", summary)
         Assert.Contains("<b>Date of Birth:</b> 31/01/1970", summary)
         Assert.Contains("<b>Visit Date:</b> 10/06/2026", summary)
+        Assert.Contains("<b>Work:</b> 333", summary)
         Assert.Contains("<b>Consultant:</b> Dr. Alan Reed, BDS", summary)
         Assert.Contains("<b>Speciality:</b> Oral Surgery", summary)
         Assert.DoesNotContain("[", summary)

@@ -17,11 +17,11 @@ INSERT INTO doctor VALUES
 INSERT INTO scanned_file_path VALUES (1, :'http_url', :'ftp_url', 'dental', 'dental');
 
 INSERT INTO patient VALUES
-    ('T100', 'MR.', 'TOM TEST', 'Line 1', 'Line 2', 'Line 3', NULL, 'M', '1970-01-31', '111', 't@example.com',
+    ('T100', 'MR.', 'TOM TEST', 'Line 1', 'Line 2', 'Line 3', NULL, 'M', '1970-01-31', '111', '333', 't@example.com',
      '222', 'Walk-in', 'Irish', 'None', 'West', 'Teacher', 'Single', 'Kim Test', 'Sister', '2019-02-03', 1),
-    ('T200', 'MS.', 'NORA NONE', NULL, NULL, NULL, NULL, 'F', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+    ('T200', 'MS.', 'NORA NONE', NULL, NULL, NULL, NULL, 'F', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
      NULL, NULL, NULL, NULL, NULL, NULL),
-    ('T300', 'MR.', 'SAM STORE', NULL, NULL, NULL, NULL, 'M', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+    ('T300', 'MR.', 'SAM STORE', NULL, NULL, NULL, NULL, 'M', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
      NULL, NULL, NULL, NULL, NULL, NULL);
 
 INSERT INTO insurance VALUES ('INS1', 'Test Mutual');
