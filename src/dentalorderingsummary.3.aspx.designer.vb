@@ -1,4 +1,0 @@
-Partial Public Class EMR_DentalOrderingSummary
-    Inherits System.Web.UI.Page
-
-End Class
