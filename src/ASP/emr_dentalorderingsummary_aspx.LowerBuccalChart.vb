@@ -18,7 +18,6 @@ Partial Public Class emr_dentalorderingsummary_aspx
     Private Function __BuildControlLBRRecL6() As HtmlGenericControl
         ' Every label builder follows the same pattern: create the element, store it in the field,
         ' set the ID, and return it for the caller to add to the tree.
-        Dim result As HtmlGenericControl
         ' HtmlGenericControl("label") renders a <label> tag with the given ID and no content. The
         ' tag stays empty until page code writes a value into it.
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
@@ -29,28 +28,23 @@ Partial Public Class emr_dentalorderingsummary_aspx
         ' Page code finds this label by this ID, and the ID must be unique among this page's
         ' controls, so renaming it means renaming the field and every lookup together.
         ctrl.ID = "LBRRecL6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLBRRecL7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         LBRRecL7 = ctrl
         ctrl.ID = "LBRRecL7"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlLBRRecL8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         LBRRecL8 = ctrl
         ctrl.ID = "LBRRecL8"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -60,7 +54,6 @@ Partial Public Class emr_dentalorderingsummary_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControldivLowerBuccalRgt() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
         divLowerBuccalRgt = ctrl
         ctrl.ID = "divLowerBuccalRgt"
@@ -203,8 +196,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    </td>" & vbCrLf & "                                                </tr>" & vbCrLf & "                                            </table>" & vbCrLf & "                                        </div>" & vbCrLf & "                                    "))
         ' The div is returned fully filled. The caller only has to add it to its own parent for
         ' the whole block to render.
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -212,7 +204,6 @@ Partial Public Class emr_dentalorderingsummary_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlimgUpperpalatalRgt() As HtmlImage
-        Dim result As HtmlImage
         Dim ctrl As HtmlImage = New HtmlImage()
         imgUpperpalatalRgt = ctrl
         ' The height of 100% only takes effect when the parent has a set height. The z-index only
@@ -220,8 +211,7 @@ Partial Public Class emr_dentalorderingsummary_aspx
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "height: 100%; width: 100%; z-index: 24;")
         ctrl.ID = "imgUpperpalatalRgt"
         ctrl.Src = ""
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     ''' <summary>
@@ -230,444 +220,356 @@ Partial Public Class emr_dentalorderingsummary_aspx
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         ' All UPR labels render as plain <label> elements, the same as the LBR labels, so any
         ' styling comes from the surrounding markup.
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR8 = ctrl
         ctrl.ID = "UPRPocR8"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR7 = ctrl
         ctrl.ID = "UPRPocR7"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR6() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR6 = ctrl
         ctrl.ID = "UPRPocR6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR5() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR5 = ctrl
         ctrl.ID = "UPRPocR5"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR4 = ctrl
         ctrl.ID = "UPRPocR4"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR3 = ctrl
         ctrl.ID = "UPRPocR3"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR2 = ctrl
         ctrl.ID = "UPRPocR2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocR1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocR1 = ctrl
         ctrl.ID = "UPRPocR1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL1 = ctrl
         ctrl.ID = "UPRPocL1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL2 = ctrl
         ctrl.ID = "UPRPocL2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL3 = ctrl
         ctrl.ID = "UPRPocL3"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL4 = ctrl
         ctrl.ID = "UPRPocL4"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL5() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL5 = ctrl
         ctrl.ID = "UPRPocL5"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL6() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL6 = ctrl
         ctrl.ID = "UPRPocL6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL7 = ctrl
         ctrl.ID = "UPRPocL7"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRPocL8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRPocL8 = ctrl
         ctrl.ID = "UPRPocL8"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR8 = ctrl
         ctrl.ID = "UPRRecR8"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR7 = ctrl
         ctrl.ID = "UPRRecR7"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR6() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR6 = ctrl
         ctrl.ID = "UPRRecR6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR5() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR5 = ctrl
         ctrl.ID = "UPRRecR5"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR4 = ctrl
         ctrl.ID = "UPRRecR4"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR3 = ctrl
         ctrl.ID = "UPRRecR3"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR2 = ctrl
         ctrl.ID = "UPRRecR2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecR1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecR1 = ctrl
         ctrl.ID = "UPRRecR1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL1 = ctrl
         ctrl.ID = "UPRRecL1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL2 = ctrl
         ctrl.ID = "UPRRecL2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL3 = ctrl
         ctrl.ID = "UPRRecL3"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL4 = ctrl
         ctrl.ID = "UPRRecL4"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL5() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL5 = ctrl
         ctrl.ID = "UPRRecL5"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL6() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL6 = ctrl
         ctrl.ID = "UPRRecL6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL7 = ctrl
         ctrl.ID = "UPRRecL7"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRRecL8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRRecL8 = ctrl
         ctrl.ID = "UPRRecL8"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR8() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR8 = ctrl
         ctrl.ID = "UPRMobR8"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR7() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR7 = ctrl
         ctrl.ID = "UPRMobR7"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR6() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR6 = ctrl
         ctrl.ID = "UPRMobR6"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR5() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR5 = ctrl
         ctrl.ID = "UPRMobR5"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR4 = ctrl
         ctrl.ID = "UPRMobR4"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR3 = ctrl
         ctrl.ID = "UPRMobR3"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR2 = ctrl
         ctrl.ID = "UPRMobR2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobR1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobR1 = ctrl
         ctrl.ID = "UPRMobR1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobL1() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobL1 = ctrl
         ctrl.ID = "UPRMobL1"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobL2() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobL2 = ctrl
         ctrl.ID = "UPRMobL2"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobL3() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobL3 = ctrl
         ctrl.ID = "UPRMobL3"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlUPRMobL4() As HtmlGenericControl
-        Dim result As HtmlGenericControl
         Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
         UPRMobL4 = ctrl
         ctrl.ID = "UPRMobL4"
-        result = ctrl
-        Return result
+        Return ctrl
     End Function
 
 End Class
