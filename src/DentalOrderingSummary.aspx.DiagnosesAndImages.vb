@@ -29,22 +29,17 @@ Partial Class EMR_DentalOrderingSummary
             Return "----"
         End Try
     End Function
-    Private Sub LoadProceureOrderImg(ByVal sNewFileName As String, ByVal Type As String, Optional ByVal sNewFileNameExam As String = "")
+    Private Sub LoadProcedureOrderImg(ByVal sNewFileName As String, ByVal Type As String, Optional ByVal sNewFileNameExam As String = "")
         Dim sFullFilePath As String
-        Dim sb As New StringBuilder()
-        Dim dt As New DataTable
-        Dim DBOrdering As New DentalOrderingBLL
         Dim Sdetails As HospitalSettingsDto = New HospitalSettingsDto
         Dim Sbll As New SettingsBLL
-        Dim ways As String
-        ways = ""
+        Dim strHostPath As String = ""
         Dim pbll As New PatientFileBLL
         Dim OpConsultDto As New OpConsultDto
         Dim OpConsultBLL As New OpConsultBLL
         Dim FolderFileDt As DataTable
         Dim Sfolder As String
         Dim res As Boolean
-        Dim tempval As Integer = 1
         Try
             Sdetails = Sbll.GetHospitalSettings()
             If sNewFileNameExam <> "" Then
@@ -65,10 +60,10 @@ Partial Class EMR_DentalOrderingSummary
 
                     FolderFileDt = pbll.GetScannedFilePath(Request("pt_no"))
                     If (FolderFileDt.Rows.Count > 0) Then
-                        ways = IIf(IsDBNull(FolderFileDt.Rows(0)("SFC_HTTPPATH")), "", FolderFileDt.Rows(0)("SFC_HTTPPATH"))
+                        strHostPath = IIf(IsDBNull(FolderFileDt.Rows(0)("SFC_HTTPPATH")), "", FolderFileDt.Rows(0)("SFC_HTTPPATH"))
                     End If
-                    If ways <> "" Then
-                        sFullFilePath = ways & "/" & Sfolder & "/" & sNewFileNameExam
+                    If strHostPath <> "" Then
+                        sFullFilePath = strHostPath & "/" & Sfolder & "/" & sNewFileNameExam
                     Else
                         sFullFilePath = Sdetails.WebImagePath & "/" & Sfolder & "/" & sNewFileNameExam
                     End If
@@ -92,7 +87,6 @@ Partial Class EMR_DentalOrderingSummary
         Dim dboBLL As New DentalOrderingBLL
         Dim OpConsultDto As New OpConsultDto
         Dim OpConsultBLL As New OpConsultBLL
-        Dim gen As New GenFunction
         Dim dt As New DataTable
         Try
 
@@ -115,20 +109,15 @@ Partial Class EMR_DentalOrderingSummary
     End Function
     Private Sub LoadDiagnosisImg(ByVal sNewFileName As String, ByVal Type As String, Optional ByVal sNewFileNameExam As String = "")
         Dim sFullFilePath As String
-        Dim sb As New StringBuilder()
-        Dim dt As New DataTable
-        Dim DBOrdering As New DentalOrderingBLL
         Dim Sdetails As HospitalSettingsDto = New HospitalSettingsDto
         Dim Sbll As New SettingsBLL
-        Dim ways As String
-        ways = ""
+        Dim strHostPath As String = ""
         Dim pbll As New PatientFileBLL
         Dim OpConsultDto As New OpConsultDto
         Dim OpConsultBLL As New OpConsultBLL
         Dim FolderFileDt As DataTable
         Dim Sfolder As String
         Dim res As Boolean
-        Dim tempval As Integer = 1
         Try
             Sdetails = Sbll.GetHospitalSettings()
             If sNewFileNameExam <> "" Then
@@ -149,10 +138,10 @@ Partial Class EMR_DentalOrderingSummary
 
                     FolderFileDt = pbll.GetScannedFilePath(Request("pt_no"))
                     If (FolderFileDt.Rows.Count > 0) Then
-                        ways = IIf(IsDBNull(FolderFileDt.Rows(0)("SFC_HTTPPATH")), "", FolderFileDt.Rows(0)("SFC_HTTPPATH"))
+                        strHostPath = IIf(IsDBNull(FolderFileDt.Rows(0)("SFC_HTTPPATH")), "", FolderFileDt.Rows(0)("SFC_HTTPPATH"))
                     End If
-                    If ways <> "" Then
-                        sFullFilePath = ways & "/" & Sfolder & "/" & sNewFileNameExam
+                    If strHostPath <> "" Then
+                        sFullFilePath = strHostPath & "/" & Sfolder & "/" & sNewFileNameExam
                     Else
                         sFullFilePath = Sdetails.WebImagePath & "/" & Sfolder & "/" & sNewFileNameExam
                     End If

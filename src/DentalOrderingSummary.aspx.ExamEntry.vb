@@ -10,9 +10,7 @@ Partial Class EMR_DentalOrderingSummary
     Private Sub GetDentalExamEntry()
         Dim objGenFunction As New GenFunction
         Dim objDoBLL As New DentalOrderingBLL
-        Dim objPatientBLL As New PatientBLL
         Dim dtDoDetails As New DataTable
-        Dim dtPoDetails As New DataTable
         Dim strResult As String = ""
 
         Try

@@ -22,11 +22,9 @@ Partial Public Class EMR_DentalOrderingSummary
     ''' outer exam section is hidden as well when its other content is hidden.
     ''' </summary>
     Private Sub GetDentalExamEntryCanvasValues()
-        Dim function1 As New GenFunction
-        Dim DentalOrderingBLL As New DentalOrderingBLL
-        Dim objPatientBLL As New PatientBLL
+        Dim objGenFunction As New GenFunction
+        Dim objDentalOrderingBLL As New DentalOrderingBLL
         Dim DentalExamDT As New DataTable
-        Dim DentalExamSrcDT As New DataTable
 
         Try
 
@@ -35,7 +33,7 @@ Partial Public Class EMR_DentalOrderingSummary
             ' the visit, doctor code and key for this call to find the right exam. If the call
             ' returns Nothing, reading Rows throws and the handler below leaves visibility
             ' unchanged.
-            DentalExamDT = DentalOrderingBLL.GetExamEntryDentalExam(Request("Pt_no"), hidVisitSlNo.Value, hidDoCode.Value, hidOpnKey.Value)
+            DentalExamDT = objDentalOrderingBLL.GetExamEntryDentalExam(Request("Pt_no"), hidVisitSlNo.Value, hidDoCode.Value, hidOpnKey.Value)
 
             ' Only the first row is read. Any further rows are ignored by both the zero check and
             ' the chart.
@@ -45,7 +43,7 @@ Partial Public Class EMR_DentalOrderingSummary
                 ' shown. With text, "0"+"0" gives "00", which still compares equal to 0 below. A
                 ' DBNull in any of these columns makes the result depend on late-bound rules
                 ' rather than on the recorded values.
-                Dim ExGrid = _
+                Dim ExamTotal = _
                 DentalExamDT.Rows(0).Item("PCN_UBUCEXAM_RPOC1") + DentalExamDT.Rows(0).Item("PCN_UBUCEXAM_RPOC2") + _
                       DentalExamDT.Rows(0).Item("PCN_UBUCEXAM_RPOC3") + _
                       DentalExamDT.Rows(0).Item("PCN_UBUCEXAM_RPOC4") + _
@@ -210,7 +208,7 @@ Partial Public Class EMR_DentalOrderingSummary
                 ' other exam content is hidden too, so that content's visibility must be settled
                 ' before this method runs. Control.Visible also reads False once any parent is
                 ' hidden, so an already hidden divExmEntry stays hidden here.
-                If ExGrid = 0 Then
+                If ExamTotal = 0 Then
                     divExmEntryCanvasContent.Visible = False
                     ' Checking the sibling here keeps other exam entries visible when only the
                     ' periodontal values are empty.
@@ -429,7 +427,7 @@ Partial Public Class EMR_DentalOrderingSummary
             ' whatever state it had when the throw happened. If the throw came partway through the
             ' cell assignments, some cells are filled and the rest keep their markup text. A value
             ' that cannot be converted to a string in the assignments lands here.
-            function1.AddToLogFile("Method : " & System.Reflection.MethodInfo.GetCurrentMethod.Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl.ToString, ex, "", "")
+            objGenFunction.AddToLogFile("Method : " & System.Reflection.MethodInfo.GetCurrentMethod.Name & " , Exception: " & ex.Message & " Exception Path : " & HttpContext.Current.Request.RawUrl.ToString, ex, "", "")
         End Try
 
     End Sub

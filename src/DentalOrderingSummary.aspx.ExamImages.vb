@@ -29,13 +29,8 @@ Partial Class EMR_DentalOrderingSummary
     ''' Load Dental Exam Images and new Images
     ''' </summary>
     Public Sub LoadExamImages(ByVal sNewFileName As String, ByVal Type As String, Optional ByVal sNewFileNameExam As String = "")
-        Dim sbAnnotation As New StringBuilder()
-
-        Dim dt As New Data.DataTable()
-        Dim objOrdering As New DentalOrderingBLL()
         Dim objHospSetupDto As New HospitalSettingsDto()
         Dim objMasSettings As New SettingsBLL()
-        Dim imgRowCnt As Integer
         Dim opnKey As String = ""
         Dim objPatientFileBLL As New PatientFileBLL()
         Dim dtscannedFile As DataTable
@@ -45,7 +40,6 @@ Partial Class EMR_DentalOrderingSummary
         Dim objOpConsultDto As New OpConsultDto()
         Dim objOpConsultBLL As New OpConsultBLL
 
-        imgRowCnt = 1
         Try
 
             objHospSetupDto = objMasSettings.GetHospitalSettings()

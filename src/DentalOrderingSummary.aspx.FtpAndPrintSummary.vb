@@ -88,8 +88,8 @@ Partial Class EMR_DentalOrderingSummary
 
         Catch ex As Exception
 
-            Dim obj As New GenFunction
-            obj.AddToLogFile("Method : " + System.Reflection.MethodBase.GetCurrentMethod().Name + " , Exception: " + ex.Message + " Exception Path : " + System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
+            Dim objGenFunction As New GenFunction
+            objGenFunction.AddToLogFile("Method : " + System.Reflection.MethodBase.GetCurrentMethod().Name + " , Exception: " + ex.Message + " Exception Path : " + System.Web.HttpContext.Current.Request.RawUrl, ex, "", "")
             Return False
 
         End Try
@@ -118,16 +118,12 @@ Partial Class EMR_DentalOrderingSummary
     Private Sub LoadTreatmentSummary(Optional ByVal Mode As String = "")
         Dim docBll As New DoctorBLL
         Dim setBll As New SettingsBLL()
-        Dim ins As New InsuranceBLL
         Dim Patient As New PatientBLL
-        Dim Hos As New HospitalBLL
         Dim Bodystr As String = ""
         Dim Footerstr As String = ""
-        Dim dtdoctor As New DataTable
-        Dim dtOpConsult As New DataTable
-        Dim Doccrt As New Criteria
+        Dim dtPatient As New DataTable
+        Dim DocCriteria As New Criteria
         Dim lstDoctor As New List(Of DoctorDto)
-        Dim objDoctor As New DoctorDto
         Dim Gen As New GenFunction
         Dim sr As StreamReader
         Dim objOpConsultationBll As OpConsultBLL
@@ -142,59 +138,56 @@ Partial Class EMR_DentalOrderingSummary
             ' encoded one by one, so they are never decoded.
             Bodystr = Server.HtmlDecode(sr.ReadToEnd)
             sr.Close()
-            ' This table holds the patient record returned by GetPatientById.
-            dtdoctor = Patient.GetPatientById(Request("PT_NO"), "", "", "", "")
-            Dim strDoccode As String = ""
-            Doccrt.Clear()
+            dtPatient = Patient.GetPatientById(Request("PT_NO"), "", "", "", "")
+            DocCriteria.Clear()
             objOpConsultationBll = New OpConsultBLL
-            objOpConsultationDto = New OpConsultDto
             ' hidOpnKey must hold a whole number. Otherwise CLng throws, and nothing is rendered.
             objOpConsultationDto = objOpConsultationBll.GetOpConsultation(CLng(hidOpnKey.Value))
-            Doccrt.Add("DoCode", "=", objOpConsultationDto.DoctorCode.Trim, "")
-            lstDoctor = docBll.Retrieve(Doccrt)
+            DocCriteria.Add("DoCode", "=", objOpConsultationDto.DoctorCode.Trim, "")
+            lstDoctor = docBll.Retrieve(DocCriteria)
             ' With no patient row, Footerstr stays empty, so the footer is cleared and the body
             ' keeps its placeholders.
-            If dtdoctor.Rows.Count > 0 Then
+            If dtPatient.Rows.Count > 0 Then
                 Gen.HospitalInformation(Bodystr, "")
-                Bodystr = Bodystr.Replace("[PatientID]", Server.HtmlEncode(dtdoctor.Rows(0)("PT_NO").ToString))
+                Bodystr = Bodystr.Replace("[PatientID]", Server.HtmlEncode(dtPatient.Rows(0)("PT_NO").ToString))
                 ' Dots are stripped from the title before ". " is added. "MR." with "A B" gives
                 ' "Mr. A B" after proper-casing.
-                Bodystr = Bodystr.Replace("[PatientName]", Server.HtmlEncode(StrConv(dtdoctor.Rows(0)("PTC_TITLE").ToString.Replace(".", "") & ". " & dtdoctor.Rows(0)("PTC_PTNAME"), VbStrConv.ProperCase)))
+                Bodystr = Bodystr.Replace("[PatientName]", Server.HtmlEncode(StrConv(dtPatient.Rows(0)("PTC_TITLE").ToString.Replace(".", "") & ". " & dtPatient.Rows(0)("PTC_PTNAME"), VbStrConv.ProperCase)))
                 ' The comma is added only when both parts are present. A null part turns into an
                 ' empty string.
-                If Not IsDBNull(dtdoctor.Rows(0)("PTC_LOADD1")) And Not IsDBNull(dtdoctor.Rows(0)("PTC_LOADD2")) Then
-                    Bodystr = Bodystr.Replace("[Address1]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_LOADD1").ToString & "," & dtdoctor.Rows(0)("PTC_LOADD2").ToString))
+                If Not IsDBNull(dtPatient.Rows(0)("PTC_LOADD1")) And Not IsDBNull(dtPatient.Rows(0)("PTC_LOADD2")) Then
+                    Bodystr = Bodystr.Replace("[Address1]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_LOADD1").ToString & "," & dtPatient.Rows(0)("PTC_LOADD2").ToString))
                 Else
-                    Bodystr = Bodystr.Replace("[Address1]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_LOADD1").ToString & dtdoctor.Rows(0)("PTC_LOADD2").ToString))
+                    Bodystr = Bodystr.Replace("[Address1]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_LOADD1").ToString & dtPatient.Rows(0)("PTC_LOADD2").ToString))
                 End If
 
-                If Not IsDBNull(dtdoctor.Rows(0)("PTC_LOADD3")) And Not IsDBNull(dtdoctor.Rows(0)("PTC_LOADD4")) Then
-                    Bodystr = Bodystr.Replace("[Address2]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_LOADD3").ToString & "," & dtdoctor.Rows(0)("PTC_LOADD4").ToString))
+                If Not IsDBNull(dtPatient.Rows(0)("PTC_LOADD3")) And Not IsDBNull(dtPatient.Rows(0)("PTC_LOADD4")) Then
+                    Bodystr = Bodystr.Replace("[Address2]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_LOADD3").ToString & "," & dtPatient.Rows(0)("PTC_LOADD4").ToString))
                 Else
-                    Bodystr = Bodystr.Replace("[Address2]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_LOADD3").ToString & dtdoctor.Rows(0)("PTC_LOADD4").ToString))
+                    Bodystr = Bodystr.Replace("[Address2]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_LOADD3").ToString & dtPatient.Rows(0)("PTC_LOADD4").ToString))
                 End If
-                Bodystr = Bodystr.Replace("[Sex]", Server.HtmlEncode(GetGender(dtdoctor.Rows(0)("PTC_SEX"))))
-                If Not IsDBNull(dtdoctor.Rows(0)("PtAge")) Then
-                    Bodystr = Bodystr.Replace("[Age]", Server.HtmlEncode(dtdoctor.Rows(0)("PtAge").ToString))
+                Bodystr = Bodystr.Replace("[Sex]", Server.HtmlEncode(GetGender(dtPatient.Rows(0)("PTC_SEX"))))
+                If Not IsDBNull(dtPatient.Rows(0)("PtAge")) Then
+                    Bodystr = Bodystr.Replace("[Age]", Server.HtmlEncode(dtPatient.Rows(0)("PtAge").ToString))
                 Else
                     Bodystr = Bodystr.Replace("[Age]", "")
                 End If
-                If IsDBNull(dtdoctor.Rows(0)("PTD_DOB")) Then
+                If IsDBNull(dtPatient.Rows(0)("PTD_DOB")) Then
                     Bodystr = Bodystr.Replace("[DOB]", "")
                 Else
                     ' Dates use a fixed dd/MM/yyyy in the invariant culture, whatever the server's
                     ' culture.
-                    Bodystr = Bodystr.Replace("[DOB]", CDate(dtdoctor.Rows(0)("PTD_DOB")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                    Bodystr = Bodystr.Replace("[DOB]", CDate(dtPatient.Rows(0)("PTD_DOB")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 End If
                 If Request("VisitDate").Trim.Length > 0 Then
                     Bodystr = Bodystr.Replace("[DoVisit]", Server.HtmlEncode(Request("VisitDate")))
                 Else
                     Bodystr = Bodystr.Replace("[DoVisit]", "")
                 End If
-                Bodystr = Bodystr.Replace("[Home]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_LOPHONE").ToString))
-                Bodystr = Bodystr.Replace("[Work]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_WORKPHONE").ToString))
-                Bodystr = Bodystr.Replace("[Email]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_EMAIL").ToString))
-                Bodystr = Bodystr.Replace("[Mobile]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_MOBILE").ToString))
+                Bodystr = Bodystr.Replace("[Home]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_LOPHONE").ToString))
+                Bodystr = Bodystr.Replace("[Work]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_WORKPHONE").ToString))
+                Bodystr = Bodystr.Replace("[Email]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_EMAIL").ToString))
+                Bodystr = Bodystr.Replace("[Mobile]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_MOBILE").ToString))
                 ' The first doctor is assumed to exist. An empty list throws here, which abandons
                 ' the whole fill through the catch.
                 Bodystr = Bodystr.Replace("[DoctorName]", Server.HtmlEncode(lstDoctor(0).Salutation & " " & lstDoctor(0).DocName.ToString))
@@ -209,21 +202,21 @@ Partial Class EMR_DentalOrderingSummary
                 Bodystr = Bodystr.Replace("[DocQualification]", Server.HtmlEncode(lstDoctor(0).DocQualification.ToString))
                 Bodystr = Bodystr.Replace("[Speciality]", Server.HtmlEncode(lstDoctor(0).DepartmentName.ToString))
 
-                Bodystr = Bodystr.Replace("[SourceOfInromation]", Server.HtmlEncode(dtdoctor.Rows(0)("SOURCEOFINFORMATION").ToString))
-                Bodystr = Bodystr.Replace("[Nationality]", Server.HtmlEncode(dtdoctor.Rows(0)("PTC_NATIONALITY").ToString))
-                Bodystr = Bodystr.Replace("[Religion]", Server.HtmlEncode(dtdoctor.Rows(0)("RELIGION").ToString))
-                Bodystr = Bodystr.Replace("[Region]", Server.HtmlEncode(dtdoctor.Rows(0)("REGION").ToString))
-                Bodystr = Bodystr.Replace("[Occupation]", Server.HtmlEncode(dtdoctor.Rows(0)("OCCUPATION").ToString))
-                Bodystr = Bodystr.Replace("[MStatus]", Server.HtmlEncode(dtdoctor.Rows(0)("MARRITALSTATUS").ToString))
-                Bodystr = Bodystr.Replace("[NextKin]", Server.HtmlEncode(dtdoctor.Rows(0)("NEXTOFKIN").ToString))
-                Bodystr = Bodystr.Replace("[Relation]", Server.HtmlEncode(dtdoctor.Rows(0)("KINRELATION").ToString))
+                Bodystr = Bodystr.Replace("[SourceOfInromation]", Server.HtmlEncode(dtPatient.Rows(0)("SOURCEOFINFORMATION").ToString))
+                Bodystr = Bodystr.Replace("[Nationality]", Server.HtmlEncode(dtPatient.Rows(0)("PTC_NATIONALITY").ToString))
+                Bodystr = Bodystr.Replace("[Religion]", Server.HtmlEncode(dtPatient.Rows(0)("RELIGION").ToString))
+                Bodystr = Bodystr.Replace("[Region]", Server.HtmlEncode(dtPatient.Rows(0)("REGION").ToString))
+                Bodystr = Bodystr.Replace("[Occupation]", Server.HtmlEncode(dtPatient.Rows(0)("OCCUPATION").ToString))
+                Bodystr = Bodystr.Replace("[MStatus]", Server.HtmlEncode(dtPatient.Rows(0)("MARRITALSTATUS").ToString))
+                Bodystr = Bodystr.Replace("[NextKin]", Server.HtmlEncode(dtPatient.Rows(0)("NEXTOFKIN").ToString))
+                Bodystr = Bodystr.Replace("[Relation]", Server.HtmlEncode(dtPatient.Rows(0)("KINRELATION").ToString))
                 ' hh with tt gives a 12-hour clock, so 14:05:09 prints as "02:05:09 PM".
                 Bodystr = Bodystr.Replace("[PrintDate]", DateTime.Now.ToString("dd/MM/yyyy hh:mm:ss tt", System.Globalization.CultureInfo.InvariantCulture))
                 Dim sdate As String
-                If IsDBNull(dtdoctor.Rows(0)("PTD_DATE")) Then
+                If IsDBNull(dtPatient.Rows(0)("PTD_DATE")) Then
                     sdate = ""
                 Else
-                    sdate = CDate(dtdoctor.Rows(0)("PTD_DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+                    sdate = CDate(dtPatient.Rows(0)("PTD_DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 End If
                 Bodystr = Bodystr.Replace("[RegDate]", sdate)
                 Bodystr = Bodystr.Replace("[UserName]", Server.HtmlEncode(StrConv(Session("UserName"), VbStrConv.ProperCase)))
@@ -233,10 +226,10 @@ Partial Class EMR_DentalOrderingSummary
                 Footerstr = PrintAreaBottom.InnerHtml
                 Footerstr = Footerstr.Replace("[PrintDate]", DateTime.Now.ToString("dd/MM/yyyy hh:mm:ss tt", System.Globalization.CultureInfo.InvariantCulture))
                 Dim sdate1 As String
-                If IsDBNull(dtdoctor.Rows(0)("PTD_DATE")) Then
+                If IsDBNull(dtPatient.Rows(0)("PTD_DATE")) Then
                     sdate1 = ""
                 Else
-                    sdate1 = CDate(dtdoctor.Rows(0)("PTD_DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+                    sdate1 = CDate(dtPatient.Rows(0)("PTD_DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
                 End If
                 Footerstr = Footerstr.Replace("[RegDate]", sdate1)
                 Footerstr = Footerstr.Replace("[UserName]", Server.HtmlEncode(StrConv(Session("UserName"), VbStrConv.ProperCase)))

@@ -21,7 +21,6 @@ Partial Public Class EMR_DentalOrderingSummary
     ''' </summary>
     Private Sub LoadPreviousVisits()
         Try
-            Dim objOpConsultBLL As New OpConsultBLL
             Dim orderingBll As New DentalOrderingBLL
             Dim Dbutil As New ClassDbFunctions
             Dim dtDocVisits As New DataTable
@@ -163,7 +162,7 @@ Partial Public Class EMR_DentalOrderingSummary
             If dtDentalOrder.Rows.Count > 0 Then
                 ' The teeth chart file name is the patient number plus "-Teeth.png". For example,
                 ' patient 1234 gives "1234-Teeth.png".
-                LoadProceureOrderImg(Request("pt_No") + "-Teeth.png", "Order", Request("pt_No") + "-Teeth.png")
+                LoadProcedureOrderImg(Request("pt_No") + "-Teeth.png", "Order", Request("pt_No") + "-Teeth.png")
                 rptDentOrder.DataSource = dtDentalOrder
                 rptDentOrder.DataBind()
                 divOrder.Visible = True

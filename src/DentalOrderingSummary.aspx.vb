@@ -31,9 +31,6 @@ Partial Class EMR_DentalOrderingSummary
     ''' </summary>
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim objDto As New OpConsultDto
-        Dim objService As New OpConsultBLL
-
         ' IsPostBack is also true for partial postbacks raised inside UpdatePanel1, so the
         ' previous visits load only on the first GET. Without this guard every postback would load
         ' the visits again and replace whatever view state had restored.
