@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' J8: the printable summary, filled from html/DentalOrderPrint.html and the footer markup.
+''' The printable summary, filled from html/DentalOrderPrint.html and the footer markup.
 ''' </summary>
 <Collection("Site")>
 Public Class PrintTests

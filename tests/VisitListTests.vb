@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1: the page opens for a patient with the header of the newest visit and the list of the
+''' The page opens for a patient with the header of the newest visit and the list of the
 ''' patient's dental visits.
 ''' </summary>
 <Collection("Site")>

@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' J2-J7: choosing a visit shows its orders, diagnoses, examination text, both periodontal charts
+''' Choosing a visit shows its orders, diagnoses, examination text, both periodontal charts
 ''' and their images.
 ''' </summary>
 <Collection("Site")>
